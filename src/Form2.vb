@@ -121,14 +121,14 @@ Public Class Form2
             If Len(ID.Text) > 0 Then
                 ' Columns indices follow the SELECT order: 3 CStreet through 11 CStatusInfo. Index
                 ' 7 (CCodeCountry) has no label.
-                If ID.Columns(3).Value.Length > 0 Then CStreet.Text = ID.Columns(3).Value Else CStreet.Text = ""
-                If ID.Columns(4).Value.Length > 0 Then CZipCode.Text = ID.Columns(4).Value Else CZipCode.Text = ""
-                If ID.Columns(5).Value.Length > 0 Then CDistrict.Text = ID.Columns(5).Value Else CDistrict.Text = ""
-                If ID.Columns(6).Value.Length > 0 Then CRegion.Text = ID.Columns(6).Value Else CRegion.Text = ""
-                If ID.Columns(8).Value.Length > 0 Then CCountry.Text = ID.Columns(8).Value Else CCountry.Text = ""
-                If ID.Columns(9).Value.Length > 0 Then CInfo.Text = ID.Columns(9).Value Else CInfo.Text = ""
-                If ID.Columns(10).Value.Length > 0 Then CStatus.Text = ID.Columns(10).Value Else CStatus.Text = ""
-                If ID.Columns(11).Value.Length > 0 Then CStatusInfo.Text = ID.Columns(11).Value Else CStatusInfo.Text = ""
+                If ID.Columns(3).Value.ToString.Length > 0 Then CStreet.Text = ID.Columns(3).Value Else CStreet.Text = ""
+                If ID.Columns(4).Value.ToString.Length > 0 Then CZipCode.Text = ID.Columns(4).Value Else CZipCode.Text = ""
+                If ID.Columns(5).Value.ToString.Length > 0 Then CDistrict.Text = ID.Columns(5).Value Else CDistrict.Text = ""
+                If ID.Columns(6).Value.ToString.Length > 0 Then CRegion.Text = ID.Columns(6).Value Else CRegion.Text = ""
+                If ID.Columns(8).Value.ToString.Length > 0 Then CCountry.Text = ID.Columns(8).Value Else CCountry.Text = ""
+                If ID.Columns(9).Value.ToString.Length > 0 Then CInfo.Text = ID.Columns(9).Value Else CInfo.Text = ""
+                If ID.Columns(10).Value.ToString.Length > 0 Then CStatus.Text = ID.Columns(10).Value Else CStatus.Text = ""
+                If ID.Columns(11).Value.ToString.Length > 0 Then CStatusInfo.Text = ID.Columns(11).Value Else CStatusInfo.Text = ""
             Else
                 CStreet.Text = ""
                 CZipCode.Text = ""

@@ -69,11 +69,11 @@ Namespace C1.Win.C1List
             Me.Column = column
         End Sub
 
-        ' The column's value in the row that the combo shows, as text.
-        Public ReadOnly Property Value As String
+        ' The column's value in the row that the combo shows, as the bound list holds it (DBNull for a null field).
+        Public ReadOnly Property Value As Object
             Get
                 If Combo.SelectedIndex < 0 Then Return ""
-                Return Convert.ToString(Column.GetValue(Combo.SelectedItem))
+                Return Column.GetValue(Combo.SelectedItem)
             End Get
         End Property
     End Class
