@@ -1,5 +1,8 @@
 Imports C1.Win.C1List
 
+' Mono's Windows Forms crashes when two forms are built on two threads at once, so the test classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class Form1Tests
 
     <Fact>
